@@ -20,6 +20,7 @@ Public Class FrmButtonSet
             Case Else
                 RadioButton1.Checked = True
         End Select
+        regkey.Close()
     End Sub
 
     Private Sub BtnSetStyle_Click(sender As Object, e As EventArgs) Handles BtnSetStyle.Click
@@ -35,6 +36,7 @@ Public Class FrmButtonSet
         'Set key value to open the Registry
         regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", True)
         regkey.SetValue("ButtonSet", style)
+        regkey.Close()
         MsgBox("Logon button style has now been set! Lock PC to see results!", MsgBoxStyle.Information, "")
     End Sub
 End Class

@@ -13,6 +13,7 @@ Public Class FrmMessage
         'Show the message that is set now
         TxtCaption.Text = regkey.GetValue("legalnoticecaption", "")
         TxtText.Text = regkey.GetValue("legalnoticetext", "")
+        regkey.Close()
     End Sub
 
     Private Sub BtnSetMessage_Click(sender As Object, e As EventArgs) Handles BtnSetMessage.Click
@@ -23,6 +24,7 @@ Public Class FrmMessage
         'Empty boxes turn the message off
         regkey.SetValue("legalnoticecaption", TxtCaption.Text)
         regkey.SetValue("legalnoticetext", TxtText.Text)
+        regkey.Close()
         MsgBox("Startup logon message has now been set!", MsgBoxStyle.Information, "")
     End Sub
 End Class

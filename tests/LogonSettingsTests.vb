@@ -7,15 +7,15 @@ Public Class LogonSettingsTests
     <Fact>
     Public Sub StartupMessageIsWrittenShownAndTurnedOff()
         FreshWindows()
-        Dim policies As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
+        Dim policies As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System"
         Using form As Form1 = Start()
             form.TabControl1.SelectedTab = form.TabPage2
             Dim message As FrmMessage = Open(Of FrmMessage)(form.Button3)
             message.TxtCaption.Text = "Notice"
             message.TxtText.Text = "Line one" & vbCrLf & "Line two"
             Assert.True(WhileModal(AddressOf message.BtnSetMessage.PerformClick, Sub(box) box.Close()))
-            Assert.Equal("Notice", policies.GetValue("legalnoticecaption"))
-            Assert.Equal("Line one" & vbCrLf & "Line two", policies.GetValue("legalnoticetext"))
+            Assert.Equal("Notice", Registry.LocalMachine.OpenSubKey(policies).GetValue("legalnoticecaption"))
+            Assert.Equal("Line one" & vbCrLf & "Line two", Registry.LocalMachine.OpenSubKey(policies).GetValue("legalnoticetext"))
             message.Close()
 
             message = Open(Of FrmMessage)(form.Button3)
@@ -23,8 +23,8 @@ Public Class LogonSettingsTests
             message.TxtCaption.Text = ""
             message.TxtText.Text = ""
             Assert.True(WhileModal(AddressOf message.BtnSetMessage.PerformClick, Sub(box) box.Close()))
-            Assert.Equal("", policies.GetValue("legalnoticecaption"))
-            Assert.Equal("", policies.GetValue("legalnoticetext"))
+            Assert.Equal("", Registry.LocalMachine.OpenSubKey(policies).GetValue("legalnoticecaption"))
+            Assert.Equal("", Registry.LocalMachine.OpenSubKey(policies).GetValue("legalnoticetext"))
             message.Close()
         End Using
     End Sub
@@ -32,15 +32,17 @@ Public Class LogonSettingsTests
     <Fact>
     Public Sub ButtonStyleIsWrittenAndShownAgain()
         FreshWindows()
-        Dim logonUI As RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI", True)
-        logonUI.DeleteValue("ButtonSet", False)
+        Dim logonUI As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI"
+        Using key As RegistryKey = Registry.LocalMachine.OpenSubKey(logonUI, True)
+            key.DeleteValue("ButtonSet", False)
+        End Using
         Using form As Form1 = Start()
             form.TabControl1.SelectedTab = form.TabPage2
             Dim style As FrmButtonSet = Open(Of FrmButtonSet)(form.Button4)
             Assert.True(style.RadioButton1.Checked)
             style.RadioButton3.Checked = True
             Assert.True(WhileModal(AddressOf style.BtnSetStyle.PerformClick, Sub(box) box.Close()))
-            Assert.Equal(2, logonUI.GetValue("ButtonSet"))
+            Assert.Equal(2, Registry.LocalMachine.OpenSubKey(logonUI).GetValue("ButtonSet"))
             style.Close()
 
             style = Open(Of FrmButtonSet)(form.Button4)

@@ -13,7 +13,7 @@ Module Standin
         Dim windir As String = root & "/Windows"
         Directory.CreateDirectory(root)
         Directory.SetCurrentDirectory(root)
-        Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\Background")
+        Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI")
         Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Policies\System")
         Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows NT\CurrentVersion").SetValue("SystemRoot", windir)
         SavePicture(windir & "\System32\oobe\background.bmp", 32, 18, Imaging.ImageFormat.Bmp)
