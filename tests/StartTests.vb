@@ -2,7 +2,7 @@ Public Class StartTests
     <Fact>
     Public Sub FirstStartSetsOemBackgroundAndMakesTheFolders()
         Dim windir As String = FreshWindows()
-        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\Background")
+        Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\Background", False)
         Using form As Form1 = Start()
             Assert.Equal(1, Registry.LocalMachine.OpenSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\Authentication\LogonUI\Background").GetValue("OEMBackground"))
             Assert.True(Directory.Exists(windir & "\Logon Personalization"))
